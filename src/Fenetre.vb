@@ -75,7 +75,7 @@ Public Class Fenetre
                     pers = New ListViewItem
                     pers.Text = taches.getListe(i).id
                     pers.SubItems.Add(taches.getListe(i).dateTache)
-                    pers.SubItems.Add(taches.getListe(i).tache)
+                    pers.SubItems.Add(taches.getListe(i).b)
                     ListTaches.Items.Add(pers)
 
                 Catch ex As Exception
@@ -166,7 +166,7 @@ Public Class Fenetre
                         pers.Text = taches.getListe(j).id
                         pers.SubItems.Add(diffTxt)
 
-                        pers.SubItems.Add(taches.getListe(j).tache)
+                        pers.SubItems.Add(taches.getListe(j).b)
                         visionTache.Items.Add(pers)
                     End If
                 Catch ex As Exception
@@ -182,8 +182,8 @@ Public Class Fenetre
     End Sub
     Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
         Dim frmOptions As New Options
-        frmOptions.nbAffAnnivs.Text = env.nbAffAnnivs
-        frmOptions.nbAffTaches.Text = env.nbAffTaches
+        frmOptions.nbAffAnnivs.Value = env.nbAffAnnivs
+        frmOptions.nbAffTaches.Value = env.nbAffTaches
         frmOptions.langauge = env.getLang
         ' If the word list is short, the remaining labels keep their designer text instead of
         ' failing the dialog.
@@ -259,7 +259,7 @@ Public Class Fenetre
         For i = 0 To taches.getLength - 1
             Try
                 If (taches.getListe(i).dateTache = calendrier.SelectionStart()) Then
-                    frmEvenements.visionEvenements.Items.Add(taches.getListe(i).tache)
+                    frmEvenements.visionEvenements.Items.Add(taches.getListe(i).b)
                 End If
             Catch ex As Exception
 
@@ -290,7 +290,7 @@ Public Class Fenetre
         ' button is shown only when editing.
         If (frmAdd.DialogResult = Windows.Forms.DialogResult.OK) Then
             ' The new id is one above getMax.
-            Amis.add(New ami(Amis.getMax + 1, frmAdd.nom.Text, frmAdd.prenom.Text, frmAdd.DateNaissance.Text, frmAdd.adresse.Text, frmAdd.telephone.Text, frmAdd.portable.Text))
+            Amis.add(New ami(Amis.getMax + 1, frmAdd.nom.Text, frmAdd.prenom.Text, frmAdd.DateNaissance.Value.ToString("dd/MM/yyyy"), frmAdd.adresse.Text, frmAdd.telephone.Text, frmAdd.portable.Text))
             Amis.enregistrerAmis("Data\listeAmis.txt")
             chargerAmis()
         End If
@@ -329,7 +329,7 @@ Public Class Fenetre
         If (frmAdd.DialogResult = Windows.Forms.DialogResult.OK) Then
             ' The entry is replaced in place under the id of the clicked row, so its id never
             ' changes on edit.
-            Amis.getListe(Amis.getAmiIndex(listAmis.GetItemAt(e.X, e.Y).Text)) = New ami(listAmis.GetItemAt(e.X, e.Y).Text, frmAdd.nom.Text, frmAdd.prenom.Text, frmAdd.DateNaissance.Text, frmAdd.adresse.Text, frmAdd.telephone.Text, frmAdd.portable.Text)
+            Amis.getListe(Amis.getAmiIndex(listAmis.GetItemAt(e.X, e.Y).Text)) = New ami(listAmis.GetItemAt(e.X, e.Y).Text, frmAdd.nom.Text, frmAdd.prenom.Text, frmAdd.DateNaissance.Value.ToString("dd/MM/yyyy"), frmAdd.adresse.Text, frmAdd.telephone.Text, frmAdd.portable.Text)
             Amis.enregistrerAmis("Data\listeAmis.txt")
             chargerAmis()
         ElseIf (frmAdd.DialogResult = Windows.Forms.DialogResult.Yes) Then
@@ -354,7 +354,7 @@ Public Class Fenetre
         End Try
         frmAdd.ShowDialog()
         If (frmAdd.DialogResult = Windows.Forms.DialogResult.OK) Then
-            taches.add(New tache(taches.getMax + 1, frmAdd.DateTache.Text, frmAdd.tache.Text))
+            taches.add(New tache(taches.getMax + 1, frmAdd.DateTache.Value.ToString("dd/MM/yyyy"), frmAdd.tache.Text))
             taches.enregistrerTaches("Data\listeTaches.txt")
             chargerTaches()
         End If
@@ -380,7 +380,7 @@ Public Class Fenetre
         Dim frmAdd As New addTache(env.words(47), env.words(49), env.words(10), env.words(11))
         Try
             frmAdd.DateTache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).dateTache
-            frmAdd.tache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).tache
+            frmAdd.tache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).b
             ' The delete button is shown only when editing an existing task, so only this form can
             ' return Yes.
             frmAdd.effacer.Visible = True
@@ -398,7 +398,7 @@ Public Class Fenetre
 
 
         If (frmAdd.DialogResult = Windows.Forms.DialogResult.OK) Then
-            taches.getListe(taches.getTacheIndex(ListTaches.GetItemAt(e.X, e.Y).Text)) = New tache(ListTaches.GetItemAt(e.X, e.Y).Text, frmAdd.DateTache.Text, frmAdd.tache.Text)
+            taches.getListe(taches.getTacheIndex(ListTaches.GetItemAt(e.X, e.Y).Text)) = New tache(ListTaches.GetItemAt(e.X, e.Y).Text, frmAdd.DateTache.Value.ToString("dd/MM/yyyy"), frmAdd.tache.Text)
             taches.enregistrerTaches("Data\listeTaches.txt")
             chargerTaches()
         ElseIf (frmAdd.DialogResult = Windows.Forms.DialogResult.Yes) Then

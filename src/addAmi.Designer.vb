@@ -205,6 +205,7 @@ Partial Class addAmi
         '
         'DateNaissance
         '
+        Me.DateNaissance.CustomFormat = "dd/MM/yyyy"
         Me.DateNaissance.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateNaissance.Location = New System.Drawing.Point(205, 12)
         Me.DateNaissance.Name = "DateNaissance"

@@ -44,9 +44,9 @@ Public Class listetaches
         End Try
         Dim tab As String() = contenu.Split(vbCrLf)
         ' Split always yields at least one element, so tab(0) exists; an empty first line means
-        ' nothing is loaded.
+        ' no task is left in the list.
         If tab.Length = 0 Or tab(0) = "" Then
-            ' ne rien faire 
+            ReDim liste(-1)
         Else
             ReDim liste(tab.Length - 1)
             For i = 0 To tab.Length - 1
