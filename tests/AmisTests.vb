@@ -22,19 +22,16 @@ Public Class AmisTests
     <Fact>
     Public Sub SansNomLeDialogueResteOuvertEtAnnulerNEnregistreRien()
         Dossier(Dupont)
-        Dim texte As String = Nothing
+        Dim messages As New List(Of String)
         Using f = Ouvrir(1)
             Repondre(AddressOf f.addFriend.PerformClick,
                      Sub(d As addAmi) d.OK_Button.PerformClick(),
-                     Sub(m As Form)
-                         texte = Message(m)
-                         m.Close()
-                     End Sub,
+                     Fermer(messages),
                      Sub(d As addAmi)
                          d.nom.Text = "Bernard"
                          d.Cancel_Button.PerformClick()
                      End Sub)
-            Assert.Equal("Vous devez au moins remplir le nom ou le prenom de cet ami", texte)
+            Assert.Equal({"Vous devez au moins remplir le nom ou le prenom de cet ami"}, messages)
             Assert.Equal({"Dupont"}, Textes(f.listAmis, 1))
             Assert.Equal(Dupont, Lire("listeAmis.txt"))
         End Using
@@ -151,12 +148,9 @@ Public Class AmisTests
         amis.add(New ami(1, "Dupont", "Jean", "01/02/2000", "", "", ""))
         amis.chargerAmis("Data\listeAmis.txt")
         Assert.Equal(1, amis.getLength())
-        Dim texte As String = Nothing
-        Repondre(Sub() amis.chargerAmis("Data\absent.txt"), Sub(m As Form)
-                                                                 texte = Message(m)
-                                                                 m.Close()
-                                                             End Sub)
-        Assert.Equal("Erreur, le fichier :''Data\absent.txt'' n'existe pas", texte)
+        Dim messages As New List(Of String)
+        Repondre(Sub() amis.chargerAmis("Data\absent.txt"), Fermer(messages))
+        Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas"}, messages)
         Assert.Equal("Dupont", amis.getAmi(1).nom)
     End Sub
 

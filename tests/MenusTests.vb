@@ -1,12 +1,5 @@
 Public Class MenusTests
 
-    Private Shared Function Fermer(textes As List(Of String)) As Action(Of Form)
-        Return Sub(m As Form)
-                   textes.Add(Message(m))
-                   m.Close()
-               End Sub
-    End Function
-
     <Fact>
     Public Sub LesOptionsChangentLaLangueEtLesJoursEtSurviventAuRedemarrage()
         ' The program lists the birthdays of the current year only: nothing to see at its end.
@@ -61,15 +54,15 @@ Public Class MenusTests
     <Fact>
     Public Sub AProposMontreLesInformationsDuProgramme()
         Dossier()
-        Dim textes As String() = Nothing
+        Dim infos As String() = Nothing
         Using f = Ouvrir()
             Repondre(AddressOf f.AProposToolStripMenuItem.PerformClick,
                      Sub(a As Apropos)
-                         textes = {a.LabelProductName.Text, a.LabelVersion.Text, a.LabelCopyright.Text, a.LabelCompanyName.Text, a.TextBoxDescription.Text}
+                         infos = {a.LabelProductName.Text, a.LabelVersion.Text, a.LabelCopyright.Text, a.LabelCompanyName.Text, a.TextBoxDescription.Text}
                          a.OKButton.PerformClick()
                      End Sub)
         End Using
-        Assert.Equal({"Always Remember", "Version 1.0.0.0", "Copyright : personne", "Acune", "AlwaysRemember vous permet de ne rater aucun anniversaire."}, textes)
+        Assert.Equal({"Always Remember", "Version 1.0.0.0", "Copyright : personne", "Acune", "AlwaysRemember vous permet de ne rater aucun anniversaire."}, infos)
     End Sub
 
     <Fact>
@@ -99,15 +92,15 @@ Public Class MenusTests
         Dossier()
         File.WriteAllText(Path.Combine("Data", "abime.txt"), "English" & vbCr & "beaucoup" & vbCr & "3")
         Dim env As New Environnement
-        Dim textes As New List(Of String)
+        Dim messages As New List(Of String)
         Repondre(Sub()
                      env.load("Data\absent.txt")
                      env.load("Data\abime.txt")
                      env.setLang("Klingon")
-                 End Sub, Fermer(textes), Fermer(textes), Fermer(textes))
+                 End Sub, Fermer(messages), Fermer(messages), Fermer(messages))
         Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas ou est corrompu",
                       "Erreur, le fichier :''Data\abime.txt'' n'existe pas ou est corrompu",
-                      "Erreur, le fichier :'' Lang\Klingon.txt '' n'existe pas ou est corrompu"}, textes)
+                      "Erreur, le fichier :'' Lang\Klingon.txt '' n'existe pas ou est corrompu"}, messages)
         Assert.Equal({"Klingon", 7, 7, "File"}, {env.getLang(), env.nbAffAnnivs, env.nbAffTaches, env.words(0)})
     End Sub
 

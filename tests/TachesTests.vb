@@ -20,19 +20,16 @@ Public Class TachesTests
     <Fact>
     Public Sub SansTexteLeDialogueResteOuvertEtAnnulerNEnregistreRien()
         Dossier(, Dentiste)
-        Dim texte As String = Nothing
+        Dim messages As New List(Of String)
         Using f = Ouvrir(2)
             Repondre(AddressOf f.addTache.PerformClick,
                      Sub(d As addTache) d.OK_Button.PerformClick(),
-                     Sub(m As Form)
-                         texte = Message(m)
-                         m.Close()
-                     End Sub,
+                     Fermer(messages),
                      Sub(d As addTache)
                          d.tache.Text = "Courses"
                          d.Cancel_Button.PerformClick()
                      End Sub)
-            Assert.Equal("Vous devez remplir la tache", texte)
+            Assert.Equal({"Vous devez remplir la tache"}, messages)
             Assert.Equal({"Dentiste"}, Textes(f.ListTaches, 2))
             Assert.Equal(Dentiste, Lire("listeTaches.txt"))
         End Using
@@ -117,12 +114,9 @@ Public Class TachesTests
     Public Sub UnFichierDeTachesAbsentSeSignale()
         Dossier()
         Dim taches As New listetaches
-        Dim texte As String = Nothing
-        Repondre(Sub() taches.chargerTaches("Data\absent.txt"), Sub(m As Form)
-                                                                   texte = Message(m)
-                                                                   m.Close()
-                                                               End Sub)
-        Assert.Equal("Erreur, le fichier :''Data\absent.txt'' n'existe pas", texte)
+        Dim messages As New List(Of String)
+        Repondre(Sub() taches.chargerTaches("Data\absent.txt"), Fermer(messages))
+        Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas"}, messages)
         Assert.Equal(0, taches.getLength())
     End Sub
 

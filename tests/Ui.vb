@@ -41,9 +41,12 @@ Module Ui
         Return lv.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(colonne).Text).ToArray()
     End Function
 
-    ' The text of an open message box: Mono keeps it in the field msgbox_text.
-    Function Message(f As Form) As String
-        Return f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    ' The answer to a message box: keeps its text, which Mono holds in msgbox_text, and closes it.
+    Function Fermer(messages As List(Of String)) As Action(Of Form)
+        Return Sub(m As Form)
+                   messages.Add(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
+                   m.Close()
+               End Sub
     End Function
 
     ''' <summary>
