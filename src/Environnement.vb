@@ -29,7 +29,11 @@ Public Class Environnement
 
     Public Sub save(ByVal fichier As String)
 
-        My.Computer.FileSystem.WriteAllText(fichier, lang + vbCr + nbAffAnnivs.ToString + vbCr + nbAffTaches.ToString, False)
+        Try
+            My.Computer.FileSystem.WriteAllText(fichier, lang + vbCr + nbAffAnnivs.ToString + vbCr + nbAffTaches.ToString, False)
+        Catch ex As Exception
+            MsgBox("Erreur, le fichier :''" & fichier & "'' n'existe pas")
+        End Try
 
     End Sub
 
@@ -42,7 +46,7 @@ Public Class Environnement
 
         Try
             donnees = My.Computer.FileSystem.ReadAllText("Lang\" & lang & ".txt")
-            words = donnees.Split(vbNewLine)
+            words = donnees.Replace(vbCrLf, vbCr).Split(vbCr)
         Catch ex As Exception
             MsgBox("Erreur, le fichier :'' Lang\" & lang & ".txt '' n'existe pas ou est corrompu")
         End Try

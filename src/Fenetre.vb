@@ -98,14 +98,13 @@ Public Class Fenetre
 
                     ' The birth date is read as day in characters 0-1 and month in characters 3-4,
                     ' placed in the current year. For example, "07/03/1990" gives 7 March of this
-                    ' year. A birthday already past this year gives a negative offset and is never
-                    ' listed. A 29 February birth date throws in a non-leap year, and the catch
-                    ' skips it.
+                    ' year. A birthday already past this year moves to next year. A 29 February
+                    ' birth date throws in a non-leap year, and the catch skips it.
                     Dim dateAnniv As New DateTime(DateTime.Now.Year, Integer.Parse(Amis.getListe(j).dateNaissance.substring(3, 2)), Integer.Parse(Amis.getListe(j).dateNaissance.substring(0, 2)))
+                    If dateAnniv < DateTime.Today Then dateAnniv = dateAnniv.AddYears(1)
                     ' DateDiff by year counts calendar-year boundaries, so this is the age reached
-                    ' this year whether or not the birthday has passed. For example, born 1990 and
-                    ' now 2024 gives 34.
-                    Dim diff As Long = DateDiff(DateInterval.Year, DateTime.Parse(Amis.getListe(j).dateNaissance).Date, New DateTime(Now.Year, Now.Month, Now.Day))
+                    ' on that birthday. For example, born 1990 and a birthday in 2024 gives 34.
+                    Dim diff As Long = DateDiff(DateInterval.Year, DateTime.Parse(Amis.getListe(j).dateNaissance).Date, dateAnniv)
                     Dim diff2 As Long = DateDiff(DateInterval.Day, New DateTime(Now.Year, Now.Month, Now.Day), dateAnniv)
                     Dim diffTxt As String
 
@@ -245,11 +244,10 @@ Public Class Fenetre
 
         For i = 0 To Amis.getLength - 1
             Try
-                Dim dateAnniv As New DateTime(DateTime.Now.Year, Integer.Parse(Amis.getListe(i).dateNaissance.substring(3, 2)), Integer.Parse(Amis.getListe(i).dateNaissance.substring(0, 2)))
-                ' dateAnniv always uses the current year, so choosing a day in another year finds
-                ' no birthdays.
+                Dim dateAnniv As New DateTime(calendrier.SelectionStart.Year, Integer.Parse(Amis.getListe(i).dateNaissance.substring(3, 2)), Integer.Parse(Amis.getListe(i).dateNaissance.substring(0, 2)))
+                ' dateAnniv uses the chosen day's year, so the age is the one reached that day.
                 If (dateAnniv = DateTime.Parse(calendrier.SelectionStart())) Then
-                    Dim diff As Long = DateDiff(DateInterval.Year, DateTime.Parse(Amis.getListe(i).dateNaissance).Date, New DateTime(Now.Year, Now.Month, Now.Day))
+                    Dim diff As Long = DateDiff(DateInterval.Year, DateTime.Parse(Amis.getListe(i).dateNaissance).Date, dateAnniv)
                     frmEvenements.visionEvenements.Items.Add(Amis.getListe(i).nom + " " + Amis.getListe(i).prenom + " " + env.words(43) + " " + diff.ToString() + " " + env.words(44))
                 End If
             Catch ex As Exception
@@ -364,13 +362,16 @@ Public Class Fenetre
         Dim i As Integer = 0
         For i = 0 To taches.getLength - 1
             ' The comparison is against today's date at midnight, so tasks dated today are kept
-            ' and only earlier ones are blanked.
-            If (DateTime.Parse(taches.getListe(i).dateTache) < New DateTime(DateTime.Now.Year, DateTime.Now.Month, DateTime.Now.Day)) Then
-                ' The blanked slot is written back to the file by the save below.
-                taches.getListe(i) = New tache
+            ' and only earlier ones are blanked. A task whose date does not parse is kept.
+            Try
+                If (DateTime.Parse(taches.getListe(i).dateTache) < New DateTime(DateTime.Now.Year, DateTime.Now.Month, DateTime.Now.Day)) Then
+                    ' The blanked slot is written back to the file by the save below.
+                    taches.getListe(i) = New tache
 
 
-            End If
+                End If
+            Catch ex As Exception
+            End Try
         Next
         taches.enregistrerTaches("Data\listeTaches.txt")
         chargerTaches()

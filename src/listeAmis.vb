@@ -77,15 +77,14 @@ Public Class listeAmis
         Try
             My.Computer.FileSystem.WriteAllText(fichier, "", False)
         Catch ex As Exception
-            ' If the file cannot be written, the list in memory is emptied and nothing is saved.
-            ReDim liste(-1)
+            ' If the file cannot be written, nothing is saved and the list in memory stays.
             MsgBox("Erreur, le fichier :''" & fichier & "'' n'existe pas")
             Exit Sub
         End Try
 
         For i = 0 To liste.Length - 1
             Try
-                If Not liste(i).nom = "" Then
+                If Not liste(i).nom = "" Or Not liste(i).prenom = "" Then
                     ' The vbCr separator goes before every record but the first, and the loader
                     ' splits on it.
                     If premier = False Then My.Computer.FileSystem.WriteAllText(fichier, vbCr, True)

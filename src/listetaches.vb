@@ -74,7 +74,6 @@ Public Class listetaches
             ' appended one by one.
             My.Computer.FileSystem.WriteAllText(fichier, "", False)
         Catch ex As Exception
-            ReDim liste(-1)
             MsgBox("Erreur, le fichier :''" & fichier & "'' n'existe pas")
             Exit Sub
         End Try

@@ -17,14 +17,17 @@ Public Class tache
 
     Public Function CompareTo(ByVal obj As Object) As Integer Implements System.IComparable.CompareTo
 
-        ' Order is string order of the formatted date followed by the task text. Equal strings
-        ' fall through and return 0.
-        If (DateTime.Parse(dateTache).ToString + b > (DateTime.Parse(obj.dateTache).ToString() + obj.b)) Then
-            Return 1
+        ' Order is by date, through its sortable form, then by the task text. Equal strings, and
+        ' a date that does not parse, fall through and return 0.
+        Try
+            If (DateTime.Parse(dateTache).ToString("s") + b > (DateTime.Parse(obj.dateTache).ToString("s") + obj.b)) Then
+                Return 1
 
-        ElseIf (DateTime.Parse(dateTache).ToString() + b < (DateTime.Parse(obj.dateTache).ToString() + obj.b)) Then
-            Return -1
-        End If
+            ElseIf (DateTime.Parse(dateTache).ToString("s") + b < (DateTime.Parse(obj.dateTache).ToString("s") + obj.b)) Then
+                Return -1
+            End If
+        Catch ex As Exception
+        End Try
 
     End Function
 End Class

@@ -2,8 +2,6 @@ Public Class MenusTests
 
     <Fact>
     Public Sub LesOptionsChangentLaLangueEtLesJoursEtSurviventAuRedemarrage()
-        ' The program lists the birthdays of the current year only: nothing to see at its end.
-        If Date.Today.AddDays(1).Year <> Date.Today.Year Then Return
         Dossier("1" & vbTab & "Dupont" & vbTab & "Jean" & vbTab & Jour(1, 1990) & vbTab & vbTab & vbTab)
         Using f = Ouvrir()
             Assert.Equal(1, f.visionAnniversaire.Items.Count)
@@ -85,6 +83,10 @@ Public Class MenusTests
         Dim relu As New Environnement
         relu.load("Data\options.txt")
         Assert.Equal({"English", 3, 7, "File", "Purge tasks"}, {relu.getLang(), relu.nbAffAnnivs, relu.nbAffTaches, relu.words(0), relu.words(53)})
+        ' A word file saved with Windows line endings.
+        File.WriteAllText(Path.Combine("Lang", "English.txt"), File.ReadAllText(Path.Combine("Lang", "English.txt")).Replace(vbCr, vbCrLf))
+        relu.setLang("English")
+        Assert.Equal({"File", "Purge tasks"}, {relu.words(0), relu.words(53)})
     End Sub
 
     <Fact>
@@ -97,10 +99,12 @@ Public Class MenusTests
                      env.load("Data\absent.txt")
                      env.load("Data\abime.txt")
                      env.setLang("Klingon")
-                 End Sub, Fermer(messages), Fermer(messages), Fermer(messages))
+                     env.save("Absent\options.txt")
+                 End Sub, Fermer(messages), Fermer(messages), Fermer(messages), Fermer(messages))
         Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas ou est corrompu",
                       "Erreur, le fichier :''Data\abime.txt'' n'existe pas ou est corrompu",
-                      "Erreur, le fichier :'' Lang\Klingon.txt '' n'existe pas ou est corrompu"}, messages)
+                      "Erreur, le fichier :'' Lang\Klingon.txt '' n'existe pas ou est corrompu",
+                      "Erreur, le fichier :''Absent\options.txt'' n'existe pas"}, messages)
         Assert.Equal({"Klingon", 7, 7, "File"}, {env.getLang(), env.nbAffAnnivs, env.nbAffTaches, env.words(0)})
     End Sub
 

@@ -81,6 +81,13 @@ Public Class TachesTests
             Assert.Empty(f.ListTaches.Items)
             Assert.Equal("", Lire("listeTaches.txt"))
         End Using
+        ' A date that does not parse neither stops the start nor the purge, and its task stays.
+        Dossier(, "1" & vbTab & Jour(-3) & vbTab & "Vieux" & vbCr & "2" & vbTab & "demain" & vbTab & "Flou")
+        Using f = Ouvrir(2)
+            f.del.PerformClick()
+            Assert.Equal({"Flou"}, Textes(f.ListTaches, 2))
+            Assert.Equal("2" & vbTab & "demain" & vbTab & "Flou", Lire("listeTaches.txt"))
+        End Using
     End Sub
 
     <Fact>
@@ -98,26 +105,30 @@ Public Class TachesTests
     Public Sub LeFichierDesTachesGardeChaqueChamp()
         Dossier()
         Dim taches As New listetaches
-        taches.add(New tache(2, "03/04/2030", "Garage"))
+        taches.add(New tache(2, "03/04/2029", "Garage"))
         taches.add(New tache())
         taches.add(New tache(9, "01/04/2030", "Dentiste"))
         taches.enregistrerTaches("Data\listeTaches.txt")
-        Assert.Equal("2" & vbTab & "03/04/2030" & vbTab & "Garage" & vbCr & "9" & vbTab & "01/04/2030" & vbTab & "Dentiste", Lire("listeTaches.txt"))
+        Assert.Equal("2" & vbTab & "03/04/2029" & vbTab & "Garage" & vbCr & "9" & vbTab & "01/04/2030" & vbTab & "Dentiste", Lire("listeTaches.txt"))
 
         Dim relues As New listetaches
         relues.chargerTaches("Data\listeTaches.txt")
-        Assert.Equal({"9 01/04/2030 Dentiste", "2 03/04/2030 Garage"}, relues.liste.Select(Function(t) t.id & " " & t.dateTache & " " & t.b))
+        Assert.Equal({"2 03/04/2029 Garage", "9 01/04/2030 Dentiste"}, relues.liste.Select(Function(t) t.id & " " & t.dateTache & " " & t.b))
         Assert.Equal(9, relues.getMax())
     End Sub
 
     <Fact>
-    Public Sub UnFichierDeTachesAbsentSeSignale()
+    Public Sub UnFichierDeTachesAbsentOuQuiNePeutSEcrireSeSignaleEtLaListeReste()
         Dossier()
         Dim taches As New listetaches
         Dim messages As New List(Of String)
-        Repondre(Sub() taches.chargerTaches("Data\absent.txt"), Fermer(messages))
-        Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas"}, messages)
-        Assert.Equal(0, taches.getLength())
+        Repondre(Sub()
+                     taches.chargerTaches("Data\absent.txt")
+                     taches.add(New tache(1, "20/06/2030", "Dentiste"))
+                     taches.enregistrerTaches("Absent\listeTaches.txt")
+                 End Sub, Fermer(messages), Fermer(messages))
+        Assert.Equal({"Erreur, le fichier :''Data\absent.txt'' n'existe pas", "Erreur, le fichier :''Absent\listeTaches.txt'' n'existe pas"}, messages)
+        Assert.Equal(1, taches.getLength())
     End Sub
 
 End Class
