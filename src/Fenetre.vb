@@ -183,7 +183,7 @@ Public Class Fenetre
         Dim frmOptions As New Options
         frmOptions.nbAffAnnivs.Value = env.nbAffAnnivs
         frmOptions.nbAffTaches.Value = env.nbAffTaches
-        frmOptions.langauge = env.getLang
+        frmOptions.language = env.getLang
         ' If the word list is short, the remaining labels keep their designer text instead of
         ' failing the dialog.
         Try

@@ -1,5 +1,5 @@
 Public Class Options
-    Public langauge As String
+    Public language As String
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -23,9 +23,9 @@ Public Class Options
             Me.lang.Items.Add(nom.Substring(0, nom.LastIndexOf(".")))
         Next
 
-        ' langauge must be set before the form loads. A value not in the list leaves nothing
+        ' language must be set before the form loads. A value not in the list leaves nothing
         ' selected.
-        Me.lang.SelectedItem = Me.langauge
+        Me.lang.SelectedItem = Me.language
 
     End Sub
 
