@@ -75,7 +75,7 @@ Public Class Fenetre
                     pers = New ListViewItem
                     pers.Text = taches.getListe(i).id
                     pers.SubItems.Add(taches.getListe(i).dateTache)
-                    pers.SubItems.Add(taches.getListe(i).b)
+                    pers.SubItems.Add(taches.getListe(i).tache)
                     ListTaches.Items.Add(pers)
 
                 Catch ex As Exception
@@ -165,7 +165,7 @@ Public Class Fenetre
                         pers.Text = taches.getListe(j).id
                         pers.SubItems.Add(diffTxt)
 
-                        pers.SubItems.Add(taches.getListe(j).b)
+                        pers.SubItems.Add(taches.getListe(j).tache)
                         visionTache.Items.Add(pers)
                     End If
                 Catch ex As Exception
@@ -257,7 +257,7 @@ Public Class Fenetre
         For i = 0 To taches.getLength - 1
             Try
                 If (taches.getListe(i).dateTache = calendrier.SelectionStart()) Then
-                    frmEvenements.visionEvenements.Items.Add(taches.getListe(i).b)
+                    frmEvenements.visionEvenements.Items.Add(taches.getListe(i).tache)
                 End If
             Catch ex As Exception
 
@@ -381,7 +381,7 @@ Public Class Fenetre
         Dim frmAdd As New addTache(env.words(47), env.words(49), env.words(10), env.words(11))
         Try
             frmAdd.DateTache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).dateTache
-            frmAdd.tache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).b
+            frmAdd.tache.Text = taches.getTache(ListTaches.GetItemAt(e.X, e.Y).Text).tache
             ' The delete button is shown only when editing an existing task, so only this form can
             ' return Yes.
             frmAdd.effacer.Visible = True

@@ -53,7 +53,7 @@ Public Class listetaches
                 Dim ligne As String = tab(i)
                 Dim sousTabs As String() = ligne.Split(vbTab)
                 ' Each task line holds three fields in the order the save writes them: id,
-                ' dateTache, b.
+                ' dateTache, tache.
                 If sousTabs.Length = 3 Then
                     liste(i) = New tache(sousTabs(0), sousTabs(1), sousTabs(2))
                     If liste(i).id > max Then
@@ -80,11 +80,11 @@ Public Class listetaches
 
         For i = 0 To liste.Length - 1
             Try
-                ' Tasks with an empty b are not written, and Nothing slots throw and are skipped
+                ' Tasks with an empty tache are not written, and Nothing slots throw and are skipped
                 ' by the Catch.
-                If Not liste(i).b = "" Then
+                If Not liste(i).tache = "" Then
                     If premier = False Then My.Computer.FileSystem.WriteAllText(fichier, vbCr, True)
-                    My.Computer.FileSystem.WriteAllText(fichier, "" & liste(i).id.ToString() & vbTab & liste(i).dateTache & vbTab & liste(i).b, True)
+                    My.Computer.FileSystem.WriteAllText(fichier, "" & liste(i).id.ToString() & vbTab & liste(i).dateTache & vbTab & liste(i).tache, True)
                     premier = False
                 End If
             Catch ex As Exception

@@ -113,7 +113,7 @@ Public Class TachesTests
 
         Dim relues As New listetaches
         relues.chargerTaches("Data\listeTaches.txt")
-        Assert.Equal({"2 03/04/2029 Garage", "9 01/04/2030 Dentiste"}, relues.liste.Select(Function(t) t.id & " " & t.dateTache & " " & t.b))
+        Assert.Equal({"2 03/04/2029 Garage", "9 01/04/2030 Dentiste"}, relues.liste.Select(Function(t) t.id & " " & t.dateTache & " " & t.tache))
         Assert.Equal(9, relues.getMax())
     End Sub
 
